@@ -1,6 +1,7 @@
 ' Stand-in for the vendor's AxScanner ActiveX control (TWAIN scanning, image viewing and OCR), which
-' cannot be had here. Its image sources are folders of page images, and it keeps the scanned pages in
-' its own page buffer and draws the active one. It has only the members that Form1 calls.
+' cannot be had here. Its image sources are folders of page images; it keeps the scanned pages in its
+' own page buffer and draws the active one in a view that can be zoomed, turned and colour adjusted.
+' It has only the members that Form1 calls.
 Imports System.Runtime.InteropServices
 
 Public Class _DScannerEvents_OCRRecognizedEvent
@@ -18,15 +19,9 @@ Public Class AxScanner
     Public Property DPI As Integer
     ' -1 keeps the pixels as they are, 0 is grey, 1 black and white, 2 true colour
     Public Property PixelType As Integer
-    Public Property View As Integer
-    Public Property ViewSize As Double
+    ' the image's offset in the view, in pixels
     Public Property FileLeft As Integer
     Public Property FileTop As Integer
-    Public Property Brightness As Double
-    Public Property Contrast As Double
-    Public Property Saturation As Double
-    Public Property Hue As Double
-    Public Property Gamma As Double
     Public Property OCRCharFilter As String
     Public Property OCRRecognizeMode As Integer
     Public Property OCRPageSegmentMode As Integer
@@ -39,6 +34,15 @@ Public Class AxScanner
     Private source As String
     ' the capture area in inches
     Private area As RectangleF
+    Private _view As Integer = 5
+    Private _viewSize As Double = 1
+    ' the view's rotation in degrees and its adjustments, which ApplyChange writes into the active page
+    Private angle As Double
+    Private _brightness As Double
+    Private _contrast As Double = 1
+    Private _saturation As Double = 1
+    Private _hue As Double
+    Private _gamma As Double = 1
 
     Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
     End Sub
@@ -185,32 +189,202 @@ Public Class AxScanner
         ShowPage(Math.Min(active, pages.Count - 1))
     End Sub
 
+    ' shows a page with a fresh view: changes not applied are dropped
     Private Sub ShowPage(ByVal index As Integer)
         active = index
+        angle = 0
+        _brightness = 0
+        _contrast = 1
+        _saturation = 1
+        _hue = 0
+        _gamma = 1
         Invalidate()
+    End Sub
+
+    ' 1 to 7 show 25, 33, 50, 75, 100, 150 and 200 % of the original, 8 shows ViewSize, 9 fits the
+    ' image to the window and 10 fits it keeping its aspect ratio
+    Public Property View As Integer
+        Get
+            Return _view
+        End Get
+        Set(ByVal value As Integer)
+            _view = value
+            Invalidate()
+        End Set
+    End Property
+
+    ' the zoom of View 8, as a fraction
+    Public Property ViewSize As Double
+        Get
+            Return _viewSize
+        End Get
+        Set(ByVal value As Double)
+            _viewSize = value
+            Invalidate()
+        End Set
+    End Property
+
+    ' added to each colour, from -1 to 1
+    Public Property Brightness As Double
+        Get
+            Return _brightness
+        End Get
+        Set(ByVal value As Double)
+            _brightness = value
+            Invalidate()
+        End Set
+    End Property
+
+    ' a factor on the distance from mid grey, from 0.1 to 4
+    Public Property Contrast As Double
+        Get
+            Return _contrast
+        End Get
+        Set(ByVal value As Double)
+            _contrast = value
+            Invalidate()
+        End Set
+    End Property
+
+    ' from 0 (grey) to 3; 1 leaves the colours
+    Public Property Saturation As Double
+        Get
+            Return _saturation
+        End Get
+        Set(ByVal value As Double)
+            _saturation = value
+            Invalidate()
+        End Set
+    End Property
+
+    ' turns the hue by -180 to 180 degrees
+    Public Property Hue As Double
+        Get
+            Return _hue
+        End Get
+        Set(ByVal value As Double)
+            _hue = value
+            Invalidate()
+        End Set
+    End Property
+
+    ' from 0.1 to 4
+    Public Property Gamma As Double
+        Get
+            Return _gamma
+        End Get
+        Set(ByVal value As Double)
+            _gamma = value
+            Invalidate()
+        End Set
+    End Property
+
+    Public Sub Rotate90()
+        RotateAt(angle + 90)
+    End Sub
+
+    Public Sub Rotate180()
+        RotateAt(angle + 180)
+    End Sub
+
+    Public Sub Rotate270()
+        RotateAt(angle + 270)
+    End Sub
+
+    ' sets the view's rotation in degrees, from the page as the buffer holds it
+    Public Sub RotateAt(ByVal angle As Double)
+        Me.angle = angle Mod 360
+        Invalidate()
+    End Sub
+
+    Public Sub Redraw()
+        Invalidate()
+    End Sub
+
+    ' the size of the active page turned by the view's angle
+    Private Function TurnedSize() As SizeF
+        Dim page As Bitmap = pages(active)
+        Dim cos As Double = Math.Abs(Math.Cos(angle * Math.PI / 180)), sin As Double = Math.Abs(Math.Sin(angle * Math.PI / 180))
+        Return New SizeF(CSng(page.Width * cos + page.Height * sin), CSng(page.Width * sin + page.Height * cos))
+    End Function
+
+    ' the active page with the view's colour adjustments: hue and saturation turn the colours around
+    ' the grey axis, contrast scales them around mid grey, brightness is added, then gamma is applied
+    Private Function Adjusted() As Bitmap
+        Dim luminance As Double() = {0.213, 0.715, 0.072}
+        Dim turn As Double(,) = {{-0.213, -0.715, 0.928}, {0.143, 0.14, -0.283}, {-0.787, 0.715, 0.072}}
+        Dim cos As Double = Math.Cos(_hue * Math.PI / 180), sin As Double = Math.Sin(_hue * Math.PI / 180)
+        Dim matrix(2, 2) As Double
+        For output As Integer = 0 To 2
+            For input As Integer = 0 To 2
+                For k As Integer = 0 To 2
+                    matrix(output, input) += _contrast * (luminance(k) + _saturation * (If(output = k, 1, 0) - luminance(k))) *
+                                             (luminance(input) + cos * (If(k = input, 1, 0) - luminance(input)) + sin * turn(k, input))
+                Next
+            Next
+        Next
+        Dim offset As Double = (1 - _contrast) / 2 + _brightness
+        Dim page As New Bitmap(pages(active))
+        Dim data As BitmapData = page.LockBits(New Rectangle(0, 0, page.Width, page.Height), ImageLockMode.ReadWrite, PixelFormat.Format32bppArgb)
+        Dim pixels(data.Stride * page.Height - 1) As Byte
+        Marshal.Copy(data.Scan0, pixels, 0, pixels.Length)
+        For p As Integer = 0 To pixels.Length - 4 Step 4
+            Dim red As Double = pixels(p + 2) / 255, green As Double = pixels(p + 1) / 255, blue As Double = pixels(p) / 255
+            For output As Integer = 0 To 2
+                Dim value As Double = offset + matrix(output, 0) * red + matrix(output, 1) * green + matrix(output, 2) * blue
+                pixels(p + 2 - output) = CByte(255 * Math.Max(0, Math.Min(1, value)) ^ _gamma)
+            Next
+        Next
+        Marshal.Copy(pixels, 0, data.Scan0, pixels.Length)
+        page.UnlockBits(data)
+        Return page
+    End Function
+
+    ' draws the active page turned and adjusted as the view holds it, scaled, with its corner at left and top
+    Private Sub DrawView(ByVal g As Graphics, ByVal left As Single, ByVal top As Single, ByVal scaleX As Single, ByVal scaleY As Single)
+        Dim turned As SizeF = TurnedSize()
+        g.TranslateTransform(left + turned.Width * scaleX / 2, top + turned.Height * scaleY / 2)
+        g.ScaleTransform(scaleX, scaleY)
+        g.RotateTransform(CSng(angle))
+        Using page As Bitmap = Adjusted()
+            g.TranslateTransform(-page.Width / 2.0F, -page.Height / 2.0F)
+            g.DrawImage(page, 0, 0, page.Width, page.Height)
+        End Using
+        g.ResetTransform()
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
-        If active >= 0 Then e.Graphics.DrawImage(pages(active), 0, 0, pages(active).Width, pages(active).Height)
+        If active < 0 Then Return
+        Dim turned As SizeF = TurnedSize()
+        Dim scaleX As Single = ClientSize.Width / turned.Width, scaleY As Single = ClientSize.Height / turned.Height
+        Select Case _view
+            Case 1 To 7
+                scaleX = {0.25F, 0.33F, 0.5F, 0.75F, 1.0F, 1.5F, 2.0F}(_view - 1)
+                scaleY = scaleX
+            Case 8
+                scaleX = CSng(_viewSize)
+                scaleY = scaleX
+            Case 10
+                scaleX = Math.Min(scaleX, scaleY)
+                scaleY = scaleX
+        End Select
+        DrawView(e.Graphics, FileLeft, FileTop, scaleX, scaleY)
     End Sub
 
-    Public Sub Rotate90()
-    End Sub
-
-    Public Sub Rotate180()
-    End Sub
-
-    Public Sub Rotate270()
-    End Sub
-
-    Public Sub RotateAt(ByVal angle As Double)
-    End Sub
-
-    Public Sub Redraw()
-    End Sub
-
+    ' writes the view's rotation and adjustments into the active page
     Public Sub ApplyChange()
+        If active < 0 Then Return
+        Dim turned As Size = Size.Round(TurnedSize())
+        Dim page As New Bitmap(turned.Width, turned.Height)
+        page.SetResolution(pages(active).HorizontalResolution, pages(active).VerticalResolution)
+        Using g As Graphics = Graphics.FromImage(page)
+            g.Clear(Color.White)
+            DrawView(g, 0, 0, 1, 1)
+        End Using
+        pages(active).Dispose()
+        pages(active) = page
+        ShowPage(active)
     End Sub
 
     Public Sub OCRSetRect(ByVal left As Integer, ByVal top As Integer, ByVal width As Integer, ByVal height As Integer)
