@@ -72,6 +72,22 @@ Public Class Form1
         End If
     End Sub
 
+    ' enable/disable OCR zone controls (left, top, width, height)
+    Private Sub chkfullpage_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkfullpage.CheckedChanged
+        ' Checked means Full Page. The zone boxes are disabled, and the OCR sends an all-zero zone.
+        If chkfullpage.Checked = True Then
+            txtocrleft.Enabled = False
+            txtocrtop.Enabled = False
+            txtocrwidth.Enabled = False
+            txtocrheight.Enabled = False
+        Else
+            txtocrleft.Enabled = True
+            txtocrtop.Enabled = True
+            txtocrwidth.Enabled = True
+            txtocrheight.Enabled = True
+        End If
+    End Sub
+
     ' rotate image by angle
     Private Sub trackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trackBar1.Scroll
         ' The track bar runs from 0 to 360. Each scroll passes the absolute angle, not a step from

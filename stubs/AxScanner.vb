@@ -1,7 +1,7 @@
 ' Stand-in for the vendor's AxScanner ActiveX control (TWAIN scanning, image viewing and OCR), which
 ' cannot be had here. Its image sources are folders of page images; it keeps the scanned pages in its
-' own page buffer and draws the active one in a view that can be zoomed, turned and colour adjusted.
-' It has only the members that Form1 calls.
+' own page buffer and draws the active one in a view that can be zoomed, turned and colour adjusted,
+' and it hands OCR to tesseract, run as a process. It has only the members that Form1 calls.
 Imports System.Runtime.InteropServices
 
 Public Class _DScannerEvents_OCRRecognizedEvent
@@ -43,6 +43,14 @@ Public Class AxScanner
     Private _saturation As Double = 1
     Private _hue As Double
     Private _gamma As Double = 1
+    ' the OCR zone in pixels; all zero is the whole page
+    Private zone As Rectangle
+    ' tesseract's codes for the form's languages, in the order of its language buttons
+    Private Shared ReadOnly Languages As String() = {"eng", "deu", "deu_frak", "ita", "nld", "por", "spa", "chi_sim", "chi_tra", "ara", "bul", "cat", "ces", "chr",
+        "dan", "dan_frak", "ell", "fin", "fra", "heb", "hin", "hun", "ind", "jpn", "kor", "lav", "lit", "nor", "pol", "ron", "rus", "slk", "slk_frak", "slv",
+        "srp_latn", "swe", "swe_frak", "tgl", "tha", "tur", "ukr", "vie"}
+    ' tesseract's page segmentation modes for the items of the form's list
+    Private Shared ReadOnly SegmentModes As Integer() = {3, 4, 5, 6, 7, 8, 9, 9, 10, 11}
 
     Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
     End Sub
@@ -388,9 +396,51 @@ Public Class AxScanner
     End Sub
 
     Public Sub OCRSetRect(ByVal left As Integer, ByVal top As Integer, ByVal width As Integer, ByVal height As Integer)
+        zone = New Rectangle(left, top, width, height)
     End Sub
 
+    ' Recognizes every page of the buffer, in order, with tesseract into one multi-page searchable PDF
+    ' at fileName. lang is the place in the form's language list, and the language data is in
+    ' datapath/tessdata. Returns 1 on success and 0 on any failure.
     Public Function OCR2SearchableMultipagePDF(ByVal fileName As String, ByVal lang As Integer, ByVal datapath As String) As Integer
-        Return 0
+        If pages.Count = 0 Then Return 0
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Try
+            Dim files As New List(Of String)
+            For Each page As Bitmap In pages
+                Dim crop As New Rectangle(0, 0, page.Width, page.Height)
+                If Not zone.IsEmpty Then crop.Intersect(zone)
+                If crop.Width <= 0 OrElse crop.Height <= 0 Then Return 0
+                Using part As New Bitmap(crop.Width, crop.Height, PixelFormat.Format24bppRgb), g As Graphics = Graphics.FromImage(part)
+                    g.DrawImage(page, New Rectangle(0, 0, crop.Width, crop.Height), crop, GraphicsUnit.Pixel)
+                    Dim image As String = Path.Combine(folder, "page" & files.Count & If(PDFUseJPEGCompression, ".jpg", ".png"))
+                    If PDFUseJPEGCompression Then
+                        Dim quality As New EncoderParameters(1)
+                        quality.Param(0) = New EncoderParameter(Encoder.Quality, CLng(PDFJPEGQuality))
+                        part.Save(image, Array.Find(ImageCodecInfo.GetImageEncoders(), Function(codec) codec.FormatID = ImageFormat.Jpeg.Guid), quality)
+                    Else
+                        part.Save(image, ImageFormat.Png)
+                    End If
+                    files.Add(image)
+                End Using
+            Next
+            File.WriteAllLines(Path.Combine(folder, "pages.txt"), files)
+            Dim arguments As String = String.Format("--tessdata-dir ""{0}"" ""{1}"" ""{2}"" -l {3} --oem {4} --psm {5} --dpi {6} -c tessedit_create_pdf=1 -c tessedit_create_txt=0",
+                                                    Path.Combine(datapath, "tessdata"), Path.Combine(folder, "pages.txt"), Path.Combine(folder, "out"), Languages(lang),
+                                                    OCRRecognizeMode, SegmentModes(OCRPageSegmentMode), CInt(pages(0).HorizontalResolution))
+            If Not String.IsNullOrEmpty(OCRCharFilter) Then arguments &= " -c ""tessedit_char_whitelist=" & OCRCharFilter & """"
+            Using tesseract As Process = Process.Start(New ProcessStartInfo("tesseract", arguments) With {.UseShellExecute = False})
+                tesseract.WaitForExit()
+                RaiseEvent OCRRecognized(Me, New _DScannerEvents_OCRRecognizedEvent())
+                If tesseract.ExitCode <> 0 Then Return 0
+            End Using
+            File.Copy(Path.Combine(folder, "out.pdf"), fileName, True)
+            Return 1
+        Catch ex As Exception
+            Return 0
+        Finally
+            Directory.Delete(folder, True)
+        End Try
     End Function
 End Class

@@ -8,6 +8,7 @@ Public MustInherit Class FormTest
 
     Protected ReadOnly Root As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Protected Form As WindowsApplication1.Form1
+    Private answering As Timer
 
     Protected Sub New()
         Directory.CreateDirectory(Root)
@@ -21,6 +22,18 @@ Public MustInherit Class FormTest
             Using side As New Bitmap(192, 96), g As Graphics = Graphics.FromImage(side)
                 g.Clear(Color.Black)
                 g.FillRectangle(New SolidBrush(colours(index)), 0, 0, 96, 96)
+                side.Save(Path.Combine(Root, name, "side" & index & ".png"))
+            End Using
+        Next
+    End Sub
+
+    ' a source whose sides are white pages 4 by 1 inches at 96 dpi, each with its text printed in black
+    Protected Sub MakeTextSource(ByVal name As String, ByVal ParamArray texts As String())
+        Directory.CreateDirectory(Path.Combine(Root, name))
+        For index As Integer = 0 To texts.Length - 1
+            Using side As New Bitmap(384, 96), g As Graphics = Graphics.FromImage(side), font As New Font("DejaVu Sans", 24, GraphicsUnit.Pixel)
+                g.Clear(Color.White)
+                g.DrawString(texts(index), font, Brushes.Black, 8, 30)
                 side.Save(Path.Combine(Root, name, "side" & index & ".png"))
             End Using
         Next
@@ -53,21 +66,20 @@ Public MustInherit Class FormTest
         End Get
     End Property
 
-    ' answers the next modal dialog from a timer that ticks inside its message loop
+    ' answers each modal dialog that opens from now on, from a timer that ticks inside its message loop
     Protected Sub Answer(ByVal action As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   For Each open As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-                                       If open IsNot Form AndAlso open.Modal Then
-                                           timer.Stop()
-                                           action(open)
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
+        If answering IsNot Nothing Then answering.Dispose()
+        answering = New Timer With {.Interval = 200}
+        AddHandler answering.Tick, Sub()
+                                       For Each open As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+                                           If open IsNot Form AndAlso open.Modal Then action(open)
+                                       Next
+                                   End Sub
+        answering.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If answering IsNot Nothing Then answering.Dispose()
         Form.Dispose()
         Directory.Delete(Root, True)
     End Sub
