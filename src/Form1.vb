@@ -122,10 +122,10 @@ Public Class Form1
             Case 3
                 AxScanner1.DPI = 600
         End Select
-        ' The list holds Default, Gray, Black & White and True Color in that order, so Default
-        ' (index 0) sends -1, Gray sends 0 and True Color sends 2. Reordering or inserting items
-        ' in Form1_Load shifts every value.
-        AxScanner1.PixelType = pixelTypeComboBox.SelectedIndex - 1
+        ' The list holds Default, Gray, Black & White and True Color in that order, and they send
+        ' -1 and the usual pixel types 1 (gray), 0 (black and white) and 2 (true color). Reordering
+        ' or inserting items in Form1_Load shifts every value.
+        AxScanner1.PixelType = New Integer() {-1, 1, 0, 2}(pixelTypeComboBox.SelectedIndex)
 
         ' specify the capture area
         If captureAreaCheckBox.Checked = False Then
@@ -408,24 +408,36 @@ Public Class Form1
         If chkfullpage.Checked Then
             AxScanner1.OCRSetRect(0, 0, 0, 0)
         Else
-            ' Convert.ToInt16 throws on non-numeric text or on values outside -32768 to 32767.
-            ' This happens before the save dialog opens, so no file is written.
-            AxScanner1.OCRSetRect(Convert.ToInt16(txtocrleft.Text), Convert.ToInt16(txtocrtop.Text), Convert.ToInt16(txtocrwidth.Text), Convert.ToInt16(txtocrheight.Text))
+            ' Empty or non-numeric text is reported before the save dialog opens, so no file is
+            ' written. Convert.ToInt16 still throws on values outside -32768 to 32767.
+            Try
+                AxScanner1.OCRSetRect(Convert.ToInt16(txtocrleft.Text), Convert.ToInt16(txtocrtop.Text), Convert.ToInt16(txtocrwidth.Text), Convert.ToInt16(txtocrheight.Text))
+            Catch ex As FormatException
+                MessageBox.Show("Zone values must be whole numbers")
+                Return
+            End Try
         End If
         ' Sets the TIFF compression type to be used when saving multi-page TIFFs.
         AxScanner1.TIFCompression = tiffCompressionComboBox.SelectedIndex
         ' Enables the use of Jpeg Compression when saving PDF files.
         If checkBox1.Checked Then
-            ' The quality text is parsed with Convert.ToInt16 as well, so bad text throws here
+            ' The quality text is parsed with Convert.ToInt16 as well, so bad text is reported here
             ' before anything is saved.
             AxScanner1.PDFUseJPEGCompression = True
             ' Sets the Jpeg Compression quality from 0 to 100 when saving PDF files.
-            AxScanner1.PDFJPEGQuality = Convert.ToInt16(textBox1.Text)
+            Try
+                AxScanner1.PDFJPEGQuality = Convert.ToInt16(textBox1.Text)
+            Catch ex As FormatException
+                MessageBox.Show("Quality must be a whole number")
+                Return
+            End Try
         Else
             AxScanner1.PDFUseJPEGCompression = False
         End If
 
         saveFileDialog1.Filter = "PDF File (*.pdf)|*.pdf"
+        ' The dialog must put the current directory back, as the relative dictfiles below rests on it.
+        saveFileDialog1.RestoreDirectory = True
 
         ' The list index is passed straight through as the mode. Each item's text starts with its
         ' own index, so items must stay in numeric order.

@@ -17,7 +17,7 @@ Public Class AxScanner
     Public Property DuplexEnabled As Boolean
     Public Property FeederEnabled As Boolean
     Public Property DPI As Integer
-    ' -1 keeps the pixels as they are, 0 is grey, 1 black and white, 2 true colour
+    ' -1 keeps the pixels as they are, 0 is black and white, 1 grey, 2 true colour
     Public Property PixelType As Integer
     ' the image's offset in the view, in pixels
     Public Property FileLeft As Integer
@@ -137,7 +137,7 @@ Public Class AxScanner
             g.DrawImage(side, New Rectangle(0, 0, width, height), crop.X * side.HorizontalResolution, crop.Y * side.VerticalResolution,
                         crop.Width * side.HorizontalResolution, crop.Height * side.VerticalResolution, GraphicsUnit.Pixel)
         End Using
-        If PixelType = 0 OrElse PixelType = 1 Then page = ToIndexed(page, PixelType = 0)
+        If PixelType = 0 OrElse PixelType = 1 Then page = ToIndexed(page, PixelType = 1)
         page.SetResolution(DPI, DPI)
         Return page
     End Function

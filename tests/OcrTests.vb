@@ -89,7 +89,7 @@ Public Class OcrTests
     End Sub
 
     <Fact>
-    Public Sub ZoneRecognizesOnlyItsPartAndBadZoneTextThrowsBeforeSaving()
+    Public Sub ZoneRecognizesOnlyItsPartAndBadZoneTextIsReportedBeforeSaving()
         ScanText("north" & Space(30) & "south")
         Dim boxes As TextBox() = {"txtocrleft", "txtocrtop", "txtocrwidth", "txtocrheight"}.Select(Function(name) Control(Of TextBox)(name)).ToArray()
         Control(Of CheckBox)("chkfullpage").Checked = False
@@ -99,7 +99,7 @@ Public Class OcrTests
         Assert.Equal("Save completed", SavePdf())
         Assert.Equal("north", PageText(1))
         boxes(2).Text = "wide"
-        Assert.Throws(Of FormatException)(Function() SavePdf())
+        Assert.Equal("Zone values must be whole numbers", SavePdf())
         Assert.False(File.Exists(Pdf))
         Control(Of CheckBox)("chkfullpage").Checked = True
         Assert.All(boxes, Sub(box) Assert.False(box.Enabled))
@@ -116,6 +116,9 @@ Public Class OcrTests
         Control(Of TextBox)("textBox1").Text = "10"
         SavePdf()
         Assert.True(New FileInfo(Pdf).Length < fine)
+        Control(Of TextBox)("textBox1").Text = ""
+        Assert.Equal("Quality must be a whole number", SavePdf())
+        Assert.False(File.Exists(Pdf))
         Control(Of CheckBox)("checkBox1").Checked = False
         SavePdf()
         Assert.DoesNotContain(" jpeg ", Run("pdfimages", "-list """ & Pdf & """"))
